@@ -1,0 +1,4 @@
+Partial Public Class configurator
+    Inherits System.Windows.Forms.Form
+
+End Class
