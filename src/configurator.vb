@@ -224,4 +224,132 @@ Partial Public Class configurator
     Friend WithEvents rad500 As System.Windows.Forms.RadioButton
     Friend WithEvents btnClear As System.Windows.Forms.Button
 
+    Private Sub configurator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+
+        ' Joins each list's controls to the shared handlers by the name pattern described above.
+        For Each ControlX As Control In Group_Controls()
+            If ControlX.Name.StartsWith("btn_Add_") Then
+                AddHandler ControlX.Click, AddressOf Add_Name
+            ElseIf ControlX.Name.EndsWith("_Up") Or ControlX.Name.EndsWith("_Down") Then
+                AddHandler ControlX.Click, AddressOf Move_Name
+            ElseIf TypeOf ControlX Is ListBox Then
+                AddHandler ControlX.DoubleClick, AddressOf Remove_Name
+            End If
+        Next
+
+    End Sub
+
+    ' Every control inside the group boxes of every tab, walked as clsConfig.Write_Config does.
+    Private Function Group_Controls() As List(Of Control)
+
+        Dim lstControls As New List(Of Control)
+
+        For Each tabX As TabPage In tabTabs.Controls
+            For Each ControlX As Control In tabX.Controls
+                If TypeOf ControlX Is GroupBox Then lstControls.AddRange(ControlX.Controls.Cast(Of Control))
+            Next
+        Next
+
+        Return lstControls
+
+    End Function
+
+    Private Sub Add_Name(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim sList As String = sender.Name.Split("_"c)(2)
+        Dim txtName As TextBox = sender.Parent.Controls("txt_" & sList)
+        Dim lbList As ListBox = sender.Parent.Controls("lst_" & sList)
+        Dim iMax As Integer = 20
+
+        ' The same limits that clsConfig.Write_Config pads each list to.
+        If sList = "Field" Then iMax = 60
+
+        If txtName.Text = "" Then Exit Sub
+
+        If lbList.Items.Count >= iMax Then
+            MsgBox("This list holds a maximum of " & iMax & " entries.", MsgBoxStyle.Information, "EZ-Guide Name Tool")
+        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtName.Text, "^[A-Z0-9_!\-$%() ]+$") Then
+            MsgBox("Valid characters are [A-Z] [0-9] _ ! - $ % ( ) and Space.", MsgBoxStyle.Information, "EZ-Guide Name Tool")
+        Else
+            lbList.Items.Add(txtName.Text)
+            txtName.Text = ""
+        End If
+
+    End Sub
+
+    Private Sub Move_Name(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim sDots() As String = sender.Name.Split("_"c)
+        Dim lbList As ListBox = sender.Parent.Controls("lst_" & sDots(1))
+        Dim iFrom As Integer = lbList.SelectedIndex
+        Dim iTo As Integer = iFrom + 1
+        Dim oName As Object
+
+        If sDots(2) = "Up" Then iTo = iFrom - 1
+
+        If iFrom < 0 Or iTo < 0 Or iTo >= lbList.Items.Count Then Exit Sub
+
+        oName = lbList.Items(iFrom)
+        lbList.Items.RemoveAt(iFrom)
+        lbList.Items.Insert(iTo, oName)
+        lbList.SelectedIndex = iTo
+
+    End Sub
+
+    Private Sub Remove_Name(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If sender.SelectedIndex >= 0 Then sender.Items.RemoveAt(sender.SelectedIndex)
+
+    End Sub
+
+    Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click, mnuOpen.Click
+
+        Dim cConfig As New clsConfig
+
+        If dlgOpen.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        If Not cConfig.Check_FileIsValid(dlgOpen.FileName) Then
+            MsgBox(dlgOpen.FileName & " is not a valid profile.", MsgBoxStyle.Information, "EZ-Guide Name Tool")
+            Exit Sub
+        End If
+
+        For Each ControlX As Control In Group_Controls()
+            If TypeOf ControlX Is ListBox Then cConfig.Load_Names(dlgOpen.FileName, ControlX)
+        Next
+
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click, mnuSave.Click
+
+        If FileOpened <> "" Then dlgSave.FileName = FileOpened
+
+        If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim cConfig As New clsConfig
+            cConfig.Write_Config(dlgSave.FileName)
+        End If
+
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+
+        If MsgBox("Clear all the names of every list?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "EZ-Guide Name Tool") <> MsgBoxResult.Yes Then Exit Sub
+
+        For Each ControlX As Control In Group_Controls()
+            If TypeOf ControlX Is ListBox Then CType(ControlX, ListBox).Items.Clear()
+        Next
+
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub mnuHelpAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpAbout.Click
+
+        MsgBox(Me.Text & vbCrLf & "Version " & My.Application.Info.Version.ToString, MsgBoxStyle.Information, "EZ-Guide Name Tool")
+
+    End Sub
+
 End Class

@@ -1,4 +1,0 @@
-Partial Public Class configurator
-    Inherits System.Windows.Forms.Form
-
-End Class
