@@ -24,37 +24,40 @@ Public Class clsConfig
 
         objList.Items.Clear()
 
-        Do
-            sLine = sIn.ReadLine
-            ' The "Names" check skips group header lines and keeps only the individual entry
-            ' lines.
-            If sLine.Contains("User" & sSplitters(1) & "Name") And Not sLine.Contains("User" & sSplitters(1) & "Names") Then
-                ' The value is taken between the first ">" and the last "<" on the line.
-                objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
-            End If
+        Try
+            Do
+                sLine = If(sIn.ReadLine, "")
+                ' The "Names" check skips group header lines and keeps only the individual entry
+                ' lines.
+                If sLine.Contains("User" & sSplitters(1) & "Name") And Not sLine.Contains("User" & sSplitters(1) & "Names") Then
+                    ' The value is taken between the first ">" and the last "<" on the line.
+                    objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
+                End If
 
-            If sLine.Contains("Event" & sSplitters(1) & "Name") And Not sLine.Contains("Event" & sSplitters(1) & "Names") Then
-                objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
-            End If
+                If sLine.Contains("Event" & sSplitters(1) & "Name") And Not sLine.Contains("Event" & sSplitters(1) & "Names") Then
+                    objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
+                End If
 
-            If sLine.Contains("Event" & sSplitters(1) & "Number") And Not sLine.Contains("Event" & sSplitters(1) & "Numbers") Then
-                objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
-            End If
+                If sLine.Contains("Event" & sSplitters(1) & "Number") And Not sLine.Contains("Event" & sSplitters(1) & "Numbers") Then
+                    objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
+                End If
 
-        Loop Until sIn.EndOfStream = True
+            Loop Until sIn.EndOfStream = True
 
-        iEvents = objList.Items.Count
+            iEvents = objList.Items.Count
 
-        ' Walks backwards so RemoveAt does not shift entries not yet checked.
-        Do While iEvents >= 1
-            If objList.Items.Item(iEvents - 1).ToString = "" Then
-                objList.Items.RemoveAt(iEvents - 1)
-            End If
-            iEvents -= 1
-        Loop
+            ' Walks backwards so RemoveAt does not shift entries not yet checked.
+            Do While iEvents >= 1
+                If objList.Items.Item(iEvents - 1).ToString = "" Then
+                    objList.Items.RemoveAt(iEvents - 1)
+                End If
+                iEvents -= 1
+            Loop
 
-        sIn.Close()
-        sIn.Dispose()
+        Finally
+            sIn.Close()
+            sIn.Dispose()
+        End Try
 
         FileOpened = sFileName
 
@@ -69,7 +72,7 @@ Public Class clsConfig
         sIn = New System.IO.StreamReader(sFileName)
         ' Stops at the first line naming a supported model, or at end of file.
         Do
-            sIsValid = sIn.ReadLine
+            sIsValid = If(sIn.ReadLine, "")
         Loop Until sIn.EndOfStream = True Or sIsValid.Contains("EZ-Guide 500") Or sIsValid.Contains("EZGuide 500") Or _
         sIsValid.Contains("GENERIC") Or sIsValid.Contains("EZ-Guide 250")
 

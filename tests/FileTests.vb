@@ -54,7 +54,7 @@ Public Class FileTests
     End Sub
 
     <Fact>
-    Public Sub LoadRefusesAFileThatIsNotAProfileAndCancelChangesNothing()
+    Public Sub LoadRefusesAFileThatIsNotAProfileOrIsEmptyAndCancelChangesNothing()
         Dim sFile As String = Path.Combine(sDir, "notes_ezg_profile.cfg")
         File.WriteAllLines(sFile, {"<Group name=""UserClientNames"">", "<String name=""UserClientName0"">X</String>", "end"})
         frmMain.lst_Client.Items.Add("KEEP")
@@ -67,6 +67,9 @@ Public Class FileTests
 
         Assert.Single(Ui.Answer(Sub() frmMain.btnLoad.PerformClick(), sFile, "Cancel"))
         Assert.Equal({"KEEP"}, frmMain.lst_Client.Items.Cast(Of String))
+
+        File.WriteAllText(sFile, "")
+        Assert.Equal("EZ-Guide Name Tool: " & sFile & " is not a valid profile.", Ui.Answer(Sub() frmMain.btnLoad.PerformClick(), sFile, "Open", "OK").Last())
     End Sub
 
     <Fact>
