@@ -14,13 +14,12 @@ Public Class clsConfig
 
         Dim sIn As New System.IO.StreamReader(sFileName)
         Dim sLine As String = ""
-        Dim iEvents As Integer = 0
-        Dim sSplitters() As String
-        Dim sSplit As String = objList.Name
+        Dim iCount As Integer = 0
+        Dim sParts() As String
 
         ' The list name must contain an underscore; the part after the first one builds the tag
         ' names searched for below.
-        sSplitters = sSplit.Split("_"c)
+        sParts = objList.Name.Split("_"c)
 
         objList.Items.Clear()
 
@@ -29,29 +28,29 @@ Public Class clsConfig
                 sLine = If(sIn.ReadLine, "")
                 ' The "Names" check skips group header lines and keeps only the individual entry
                 ' lines.
-                If sLine.Contains("User" & sSplitters(1) & "Name") And Not sLine.Contains("User" & sSplitters(1) & "Names") Then
+                If sLine.Contains("User" & sParts(1) & "Name") And Not sLine.Contains("User" & sParts(1) & "Names") Then
                     ' The value is taken between the first ">" and the last "<" on the line.
                     objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
                 End If
 
-                If sLine.Contains("Event" & sSplitters(1) & "Name") And Not sLine.Contains("Event" & sSplitters(1) & "Names") Then
+                If sLine.Contains("Event" & sParts(1) & "Name") And Not sLine.Contains("Event" & sParts(1) & "Names") Then
                     objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
                 End If
 
-                If sLine.Contains("Event" & sSplitters(1) & "Number") And Not sLine.Contains("Event" & sSplitters(1) & "Numbers") Then
+                If sLine.Contains("Event" & sParts(1) & "Number") And Not sLine.Contains("Event" & sParts(1) & "Numbers") Then
                     objList.Items.Add(sLine.Substring(sLine.IndexOf(">") + 1, sLine.LastIndexOf("<") - sLine.IndexOf(">") - 1))
                 End If
 
             Loop Until sIn.EndOfStream = True
 
-            iEvents = objList.Items.Count
+            iCount = objList.Items.Count
 
             ' Walks backwards so RemoveAt does not shift entries not yet checked.
-            Do While iEvents >= 1
-                If objList.Items.Item(iEvents - 1).ToString = "" Then
-                    objList.Items.RemoveAt(iEvents - 1)
+            Do While iCount >= 1
+                If objList.Items.Item(iCount - 1).ToString = "" Then
+                    objList.Items.RemoveAt(iCount - 1)
                 End If
-                iEvents -= 1
+                iCount -= 1
             Loop
 
         Finally
@@ -67,21 +66,21 @@ Public Class clsConfig
 
         Dim bIsValid As Boolean = False
         Dim sIn As System.IO.StreamReader
-        Dim sIsValid As String = ""
+        Dim sLine As String = ""
 
         sIn = New System.IO.StreamReader(sFileName)
         ' Stops at the first line naming a supported model, or at end of file.
         Do
-            sIsValid = If(sIn.ReadLine, "")
-        Loop Until sIn.EndOfStream = True Or sIsValid.Contains("EZ-Guide 500") Or sIsValid.Contains("EZGuide 500") Or _
-        sIsValid.Contains("GENERIC") Or sIsValid.Contains("EZ-Guide 250")
+            sLine = If(sIn.ReadLine, "")
+        Loop Until sIn.EndOfStream = True Or sLine.Contains("EZ-Guide 500") Or sLine.Contains("EZGuide 500") Or _
+        sLine.Contains("GENERIC") Or sLine.Contains("EZ-Guide 250")
 
         sIn.Close()
         sIn.Dispose()
 
         ' Checked again because the loop also ends at end of file on a line without a model name.
-        If sIsValid.Contains("EZ-Guide 500") Or sIsValid.Contains("EZGuide 500") Or sIsValid.Contains("GENERIC") _
-        Or sIsValid.Contains("EZ-Guide 250") Then bIsValid = True
+        If sLine.Contains("EZ-Guide 500") Or sLine.Contains("EZGuide 500") Or sLine.Contains("GENERIC") _
+        Or sLine.Contains("EZ-Guide 250") Then bIsValid = True
 
         Return bIsValid
 
@@ -97,7 +96,7 @@ Public Class clsConfig
 
 
         Dim sOut As New System.IO.StreamWriter(sFileName)
-        Dim sDots(0) As String
+        Dim sParts(0) As String
         Dim iCount As Integer = 0
         Dim lbList As ListBox
         Dim sNamesString As String = ""
@@ -139,16 +138,16 @@ Public Class clsConfig
 
                 If TypeOf ControlX Is GroupBox Then
 
-                    For Each GroupProperty As Control In ControlX.Controls
+                    For Each GroupControl As Control In ControlX.Controls
 
-                        If TypeOf GroupProperty Is ListBox Then
+                        If TypeOf GroupControl Is ListBox Then
 
-                            lbList = GroupProperty
+                            lbList = GroupControl
 
-                            sDots = lbList.Name.Split("_"c)
+                            sParts = lbList.Name.Split("_"c)
 
                             ' Field lists get 60 entries and every other list gets 20.
-                            If sDots(1) = "Field" Then
+                            If sParts(1) = "Field" Then
                                 iMax = 60
                             Else
                                 iMax = 20
@@ -156,14 +155,14 @@ Public Class clsConfig
 
                             ' EPA lists use Numbers/Number tags, which Load_Names reads back
                             ' through its Event Number match.
-                            If sDots(1).Contains("EPA") Then
-                                sNamesString = "<Group name=""" & lbList.Tag & sDots(1) & "Numbers" & Chr(34) & " description=" & Chr(34) & Chr(34) & ">"
-                                sNameString = "<String name=""" & lbList.Tag & sDots(1) & "Number"
+                            If sParts(1).Contains("EPA") Then
+                                sNamesString = "<Group name=""" & lbList.Tag & sParts(1) & "Numbers" & Chr(34) & " description=" & Chr(34) & Chr(34) & ">"
+                                sNameString = "<String name=""" & lbList.Tag & sParts(1) & "Number"
 
                             Else
 
-                                sNamesString = "<Group name=""" & lbList.Tag & sDots(1) & "Names" & Chr(34) & " description=" & Chr(34) & Chr(34) & ">"
-                                sNameString = "<String name=""" & lbList.Tag & sDots(1) & "Name"
+                                sNamesString = "<Group name=""" & lbList.Tag & sParts(1) & "Names" & Chr(34) & " description=" & Chr(34) & Chr(34) & ">"
+                                sNameString = "<String name=""" & lbList.Tag & sParts(1) & "Name"
 
                             End If
 

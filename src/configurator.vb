@@ -279,13 +279,13 @@ Partial Public Class configurator
 
     Private Sub Move_Name(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim sDots() As String = sender.Name.Split("_"c)
-        Dim lbList As ListBox = sender.Parent.Controls("lst_" & sDots(1))
+        Dim sParts() As String = sender.Name.Split("_"c)
+        Dim lbList As ListBox = sender.Parent.Controls("lst_" & sParts(1))
         Dim iFrom As Integer = lbList.SelectedIndex
         Dim iTo As Integer = iFrom + 1
         Dim oName As Object
 
-        If sDots(2) = "Up" Then iTo = iFrom - 1
+        If sParts(2) = "Up" Then iTo = iFrom - 1
 
         If iFrom < 0 Or iTo < 0 Or iTo >= lbList.Items.Count Then Exit Sub
 
