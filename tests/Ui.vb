@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Reaches the program's own default form, shown as the program shows it, and answers the modal
 ' windows (message boxes, file dialogs) that it opens while a test runs.
 Friend Module Ui
